@@ -63,6 +63,25 @@ End Class
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
  System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="GetKeywordTraffic1Response", WrapperNamespace:="http://smsc.vianett.no/CPA/", IsWrapped:=true)>  _
+Public Class GetKeywordTraffic1Response
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=0)>  _
+    Public GetKeywordTraffic1Result As KeywordTrafficResponse
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal GetKeywordTraffic1Result As KeywordTrafficResponse)
+        MyBase.New
+        Me.GetKeywordTraffic1Result = GetKeywordTraffic1Result
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
  System.ServiceModel.MessageContractAttribute(WrapperName:="UpdateKeyword2", WrapperNamespace:="http://smsc.vianett.no/CPA/", IsWrapped:=true)>  _
 Public Class UpdateKeyword2Request
     
@@ -106,5 +125,24 @@ Public Class UpdateKeyword2Request
         Me.Keyword = Keyword
         Me.CampaignId = CampaignId
         Me.TypeId = TypeId
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="UpdateKeyword2Response", WrapperNamespace:="http://smsc.vianett.no/CPA/", IsWrapped:=true)>  _
+Public Class UpdateKeyword2Response
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=0)>  _
+    Public UpdateKeyword2Result As UpdateKeywordResponse
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal UpdateKeyword2Result As UpdateKeywordResponse)
+        MyBase.New
+        Me.UpdateKeyword2Result = UpdateKeyword2Result
     End Sub
 End Class

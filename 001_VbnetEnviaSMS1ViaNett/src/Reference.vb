@@ -128,6 +128,25 @@ Public Class SendSMS_Advanced4Request
     End Sub
 End Class
 
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="SendSMS_Advanced4Response", WrapperNamespace:="http://smsc.vianett.no/CPA/", IsWrapped:=true)>  _
+Public Class SendSMS_Advanced4Response
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=0)>  _
+    Public SendSMS_Advanced4Result As String
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal SendSMS_Advanced4Result As String)
+        MyBase.New
+        Me.SendSMS_Advanced4Result = SendSMS_Advanced4Result
+    End Sub
+End Class
+
 ''' <summary>
 ''' Same members and orders as SendSMS_Advanced4Request, with Priority appended at Order 16. The
 ''' wrapper name is the only thing that selects the operation, so the two classes cannot be
@@ -228,6 +247,25 @@ Public Class SendSMS_Advanced5Request
     End Sub
 End Class
 
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="SendSMS_Advanced5Response", WrapperNamespace:="http://smsc.vianett.no/CPA/", IsWrapped:=true)>  _
+Public Class SendSMS_Advanced5Response
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=0)>  _
+    Public SendSMS_Advanced5Result As String
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal SendSMS_Advanced5Result As String)
+        MyBase.New
+        Me.SendSMS_Advanced5Result = SendSMS_Advanced5Result
+    End Sub
+End Class
+
 ''' <summary>
 ''' Request body for SendSMS_Bulk2, which carries one message text and many recipient numbers in
 ''' tels. Element names in this class are lower or camel case, unlike the Advanced requests, and
@@ -317,6 +355,25 @@ Public Class SendSMS_Bulk2Request
     End Sub
 End Class
 
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="SendSMS_Bulk2Response", WrapperNamespace:="http://smsc.vianett.no/CPA/", IsWrapped:=true)>  _
+Public Class SendSMS_Bulk2Response
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=0)>  _
+    Public SendSMS_Bulk2Result As String
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal SendSMS_Bulk2Result As String)
+        MyBase.New
+        Me.SendSMS_Bulk2Result = SendSMS_Bulk2Result
+    End Sub
+End Class
+
 ''' <summary>
 ''' Request body for SgCreateMessage, which addresses groups by id rather than individual
 ''' numbers. The sender is a String here, not the Long and alpha pair used by the send requests.
@@ -377,6 +434,25 @@ Public Class SgCreateMessageRequest
         Me.message = message
         Me.pricegroup = pricegroup
         Me.sendDate = sendDate
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="SgCreateMessageResponse", WrapperNamespace:="http://smsc.vianett.no/CPA/", IsWrapped:=true)>  _
+Public Class SgCreateMessageResponse
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=0)>  _
+    Public SgCreateMessageResult As Integer
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal SgCreateMessageResult As Integer)
+        MyBase.New
+        Me.SgCreateMessageResult = SgCreateMessageResult
     End Sub
 End Class
 
@@ -449,6 +525,25 @@ Public Class UpdateSubAccountSettings1Request
     End Sub
 End Class
 
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="UpdateSubAccountSettings1Response", WrapperNamespace:="http://smsc.vianett.no/CPA/", IsWrapped:=true)>  _
+Public Class UpdateSubAccountSettings1Response
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=0)>  _
+    Public UpdateSubAccountSettings1Result As UpdateSubAccountSettingsResponse
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal UpdateSubAccountSettings1Result As UpdateSubAccountSettingsResponse)
+        MyBase.New
+        Me.UpdateSubAccountSettings1Result = UpdateSubAccountSettings1Result
+    End Sub
+End Class
+
 ''' <summary>
 ''' Request body for GetSubAccountConsumption1. StartDate is required, while EndDate may be nil.
 ''' </summary>
@@ -485,6 +580,25 @@ Public Class GetSubAccountConsumption1Request
         Me.Password = Password
         Me.StartDate = StartDate
         Me.EndDate = EndDate
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="GetSubAccountConsumption1Response", WrapperNamespace:="http://smsc.vianett.no/CPA/", IsWrapped:=true)>  _
+Public Class GetSubAccountConsumption1Response
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=0)>  _
+    Public GetSubAccountConsumption1Result As GetSubAccountConsumptionResponse
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal GetSubAccountConsumption1Result As GetSubAccountConsumptionResponse)
+        MyBase.New
+        Me.GetSubAccountConsumption1Result = GetSubAccountConsumption1Result
     End Sub
 End Class
 
@@ -537,6 +651,25 @@ Public Class CreateKeyword2Request
         Me.Keyword = Keyword
         Me.CampaignId = CampaignId
         Me.TypeId = TypeId
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="CreateKeyword2Response", WrapperNamespace:="http://smsc.vianett.no/CPA/", IsWrapped:=true)>  _
+Public Class CreateKeyword2Response
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=0)>  _
+    Public CreateKeyword2Result As CreateKeywordResponse
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal CreateKeyword2Result As CreateKeywordResponse)
+        MyBase.New
+        Me.CreateKeyword2Result = CreateKeyword2Result
     End Sub
 End Class
 
@@ -614,5 +747,24 @@ Public Class SetupEnabledOrDisabledServicesOnKeyword1Request
         Me.NumberLookupEnabled = NumberLookupEnabled
         Me.SmsConfirmEnabled = SmsConfirmEnabled
         Me.WebtoolsMoSyntaxForwardEnabled = WebtoolsMoSyntaxForwardEnabled
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="SetupEnabledOrDisabledServicesOnKeyword1Response", WrapperNamespace:="http://smsc.vianett.no/CPA/", IsWrapped:=true)>  _
+Public Class SetupEnabledOrDisabledServicesOnKeyword1Response
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=0)>  _
+    Public SetupEnabledOrDisabledServicesOnKeyword1Result As SetupServiceOnKeywordResponse
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal SetupEnabledOrDisabledServicesOnKeyword1Result As SetupServiceOnKeywordResponse)
+        MyBase.New
+        Me.SetupEnabledOrDisabledServicesOnKeyword1Result = SetupEnabledOrDisabledServicesOnKeyword1Result
     End Sub
 End Class

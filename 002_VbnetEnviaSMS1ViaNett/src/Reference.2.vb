@@ -497,6 +497,122 @@ Public Class AccountInfo
 End Class
 
 ''' <summary>
+''' One country of a keyword list: its MCC and name, with the account's keywords there.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2556.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://smsc.vianett.no/CPA/")>  _
+Public Class KeywordCountry
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private mCCField As Integer
+    
+    Private countryNameField As String
+    
+    Private keywordsField() As KeywordInfo
+    
+    <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+    Public Property MCC() As Integer
+        Get
+            Return Me.mCCField
+        End Get
+        Set
+            Me.mCCField = value
+            Me.RaisePropertyChanged("MCC")
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Order:=1)>  _
+    Public Property CountryName() As String
+        Get
+            Return Me.countryNameField
+        End Get
+        Set
+            Me.countryNameField = value
+            Me.RaisePropertyChanged("CountryName")
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlArrayAttribute(Order:=2)>  _
+    Public Property Keywords() As KeywordInfo()
+        Get
+            Return Me.keywordsField
+        End Get
+        Set
+            Me.keywordsField = value
+            Me.RaisePropertyChanged("Keywords")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+''' <summary>
+''' One account of a keyword traffic report, with the statistics of its keywords.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2556.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://smsc.vianett.no/CPA/")>  _
+Public Class KeywordAccountInfo
+    Inherits Object
+    Implements System.ComponentModel.INotifyPropertyChanged
+    
+    Private companyIdField As Integer
+    
+    Private companyNameField As String
+    
+    Private keywordsField() As KeywordStats
+    
+    <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+    Public Property CompanyId() As Integer
+        Get
+            Return Me.companyIdField
+        End Get
+        Set
+            Me.companyIdField = value
+            Me.RaisePropertyChanged("CompanyId")
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Order:=1)>  _
+    Public Property CompanyName() As String
+        Get
+            Return Me.companyNameField
+        End Get
+        Set
+            Me.companyNameField = value
+            Me.RaisePropertyChanged("CompanyName")
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlArrayAttribute(Order:=2)>  _
+    Public Property Keywords() As KeywordStats()
+        Get
+            Return Me.keywordsField
+        End Get
+        Set
+            Me.keywordsField = value
+            Me.RaisePropertyChanged("Keywords")
+        End Set
+    End Property
+    
+    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+    Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+        RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+    End Sub
+End Class
+
+''' <summary>
 ''' Every response derives from this class. XmlInclude lists each derived type so that
 ''' XmlSerializer can read and write it wherever a GeneralResponse is expected. A new response
 ''' class needs its own XmlInclude line here, or serializing it through the base type throws
