@@ -16,13 +16,13 @@ Partial Public Class Gateway
     Private Function Send(account As Account, customerId As String, fromNr As Long, fromAlpha As String, tels As IEnumerable(Of Long), text As String, priceGroup As Integer, campaignId As Integer, sendDate As Date?) As String
         If account Is Nothing Then Return "ERROR " & WrongLogin
         If String.IsNullOrEmpty(text) Then Return "ERROR Empty message text"
-        For Each tel In tels
-            If Place(CStr(tel)) Is Nothing Then Return "ERROR Unknown recipient " & tel
-        Next
+        Dim placed = tels.Select(Function(tel) New With {tel, .Country = Place(CStr(tel))}).ToList()
+        Dim unplaced = placed.FirstOrDefault(Function(p) p.Country Is Nothing)
+        If unplaced IsNot Nothing Then Return "ERROR Unknown recipient " & unplaced.tel
         Dim ids As New List(Of Integer)()
-        For Each tel In tels
+        For Each recipient In placed
             Dim message As New Sms With {.Id = NewId(), .CompanyId = account.CompanyId, .CustomerId = customerId, .FromNr = fromNr, .FromAlpha = fromAlpha,
-                .Tel = tel, .Text = text, .PriceGroup = priceGroup, .CampaignId = campaignId, .Country = Place(CStr(tel)), .SendDate = If(sendDate, Date.Now)}
+                .Tel = recipient.tel, .Text = text, .PriceGroup = priceGroup, .CampaignId = campaignId, .Country = recipient.Country, .SendDate = If(sendDate, Date.Now)}
             messages.Add(message)
             ids.Add(message.Id)
         Next
