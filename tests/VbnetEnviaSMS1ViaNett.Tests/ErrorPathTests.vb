@@ -54,7 +54,7 @@ Public Class ErrorPathTests
     Public Sub NothingInANullableMemberGoesOutAsNilAndTheCallAnswers()
         Dim id = Client.SendSMS_Bulk2(User, Pass, 1, 0, "Shop", {4790000051}, "now", 0, 0, False, Nothing, Nothing, Nothing).Substring(3)
         Assert.Equal("Delivered", Client.MTStatus1(User, Pass, "", id, True).DeliveryStatus)
-        Dim number = Client.CheckKeyword2(User, Pass, 242, "ANY").Keywords(0).AccessNumber
+        Dim number = AccessNumber()
         Client.CreateKeyword2(User, Pass, 242, number, "INFO", Nothing, Nothing)
         Gateway.ReceiveSms(4790000052, number, "INFO", Date.Now.AddYears(-1))
         Dim all = Client.GetKeywordTraffic1(User, Pass, Nothing, Nothing)

@@ -22,6 +22,11 @@ Public MustInherit Class GatewayTest
         Client = New CPAWebServiceSoapClient(New BasicHttpBinding(), New EndpointAddress(Address))
     End Sub
 
+    ''' <summary>The first access number of Norway, as the gateway reports it.</summary>
+    Protected Function AccessNumber() As String
+        Return Client.CheckKeyword2(User, Pass, 242, "ANY").Keywords(0).AccessNumber
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Client.Abort()
         Gateway.Stop()

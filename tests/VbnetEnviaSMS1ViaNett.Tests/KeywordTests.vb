@@ -2,11 +2,6 @@
 Public Class KeywordTests
     Inherits GatewayTest
 
-    ''' <summary>The first access number of Norway, as the gateway reports it.</summary>
-    Private Function AccessNumber() As String
-        Return Client.CheckKeyword2(User, Pass, 242, "ANY").Keywords(0).AccessNumber
-    End Function
-
     <Fact>
     Public Sub KeywordIsCreatedListedUpdatedAndDeleted()
         Assert.Contains(242, Client.GetAvailableKeywordCountries1(User, Pass).Countries.Select(Function(c) c.MCC))
