@@ -294,13 +294,9 @@ Public Class CPAWebServiceSoapClient
         inValue.ScheduledDate = ScheduledDate
         inValue.ReplyPathId = ReplyPathId
         inValue.ReplyPathValue = ReplyPathValue
-        ' The cast to the interface binds the call to the member that takes the request object
-        ' and implements the contract. That member is the one that forwards to the channel.
-        Dim retVal As Vbnet_EnviaSMS1.ViaNett.SendSMS_Advanced4Response = CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).SendSMS_Advanced4(inValue)
         ' Only the result field is handed back, and anything else the response object carries
-        ' is dropped. If the call fails, an exception is raised before this line and nothing
-        ' is returned.
-        Return retVal.SendSMS_Advanced4Result
+        ' is dropped. If the call fails, an exception is raised and nothing is returned.
+        Return Me.SendSMS_Advanced4(inValue).SendSMS_Advanced4Result
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -330,7 +326,7 @@ Public Class CPAWebServiceSoapClient
         inValue.ScheduledDate = ScheduledDate
         inValue.ReplyPathId = ReplyPathId
         inValue.ReplyPathValue = ReplyPathValue
-        Return CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).SendSMS_Advanced4Async(inValue)
+        Return Me.SendSMS_Advanced4Async(inValue)
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -361,8 +357,7 @@ Public Class CPAWebServiceSoapClient
         inValue.ReplyPathId = ReplyPathId
         inValue.ReplyPathValue = ReplyPathValue
         inValue.Priority = Priority
-        Dim retVal As Vbnet_EnviaSMS1.ViaNett.SendSMS_Advanced5Response = CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).SendSMS_Advanced5(inValue)
-        Return retVal.SendSMS_Advanced5Result
+        Return Me.SendSMS_Advanced5(inValue).SendSMS_Advanced5Result
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -393,7 +388,7 @@ Public Class CPAWebServiceSoapClient
         inValue.ReplyPathId = ReplyPathId
         inValue.ReplyPathValue = ReplyPathValue
         inValue.Priority = Priority
-        Return CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).SendSMS_Advanced5Async(inValue)
+        Return Me.SendSMS_Advanced5Async(inValue)
     End Function
     
     ''' <summary>
@@ -435,8 +430,7 @@ Public Class CPAWebServiceSoapClient
         inValue.ScheduledDate = ScheduledDate
         inValue.ReplyPathId = ReplyPathId
         inValue.ReplyPathValue = ReplyPathValue
-        Dim retVal As Vbnet_EnviaSMS1.ViaNett.SendSMS_Bulk2Response = CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).SendSMS_Bulk2(inValue)
-        Return retVal.SendSMS_Bulk2Result
+        Return Me.SendSMS_Bulk2(inValue).SendSMS_Bulk2Result
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -463,7 +457,7 @@ Public Class CPAWebServiceSoapClient
         inValue.ScheduledDate = ScheduledDate
         inValue.ReplyPathId = ReplyPathId
         inValue.ReplyPathValue = ReplyPathValue
-        Return CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).SendSMS_Bulk2Async(inValue)
+        Return Me.SendSMS_Bulk2Async(inValue)
     End Function
     
     ''' <summary>
@@ -550,8 +544,7 @@ Public Class CPAWebServiceSoapClient
         inValue.message = message
         inValue.pricegroup = pricegroup
         inValue.sendDate = sendDate
-        Dim retVal As Vbnet_EnviaSMS1.ViaNett.SgCreateMessageResponse = CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).SgCreateMessage(inValue)
-        Return retVal.SgCreateMessageResult
+        Return Me.SgCreateMessage(inValue).SgCreateMessageResult
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -573,7 +566,7 @@ Public Class CPAWebServiceSoapClient
         inValue.message = message
         inValue.pricegroup = pricegroup
         inValue.sendDate = sendDate
-        Return CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).SgCreateMessageAsync(inValue)
+        Return Me.SgCreateMessageAsync(inValue)
     End Function
     
     ''' <summary>
@@ -609,8 +602,7 @@ Public Class CPAWebServiceSoapClient
         inValue.MsgLimitActive = MsgLimitActive
         inValue.FromNrEnabled = FromNrEnabled
         inValue.PriceGroupEnabled = PriceGroupEnabled
-        Dim retVal As Vbnet_EnviaSMS1.ViaNett.UpdateSubAccountSettings1Response = CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).UpdateSubAccountSettings1(inValue)
-        Return retVal.UpdateSubAccountSettings1Result
+        Return Me.UpdateSubAccountSettings1(inValue).UpdateSubAccountSettings1Result
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -633,7 +625,7 @@ Public Class CPAWebServiceSoapClient
         inValue.MsgLimitActive = MsgLimitActive
         inValue.FromNrEnabled = FromNrEnabled
         inValue.PriceGroupEnabled = PriceGroupEnabled
-        Return CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).UpdateSubAccountSettings1Async(inValue)
+        Return Me.UpdateSubAccountSettings1Async(inValue)
     End Function
     
     ''' <summary>
@@ -663,8 +655,7 @@ Public Class CPAWebServiceSoapClient
         inValue.Password = Password
         inValue.StartDate = StartDate
         inValue.EndDate = EndDate
-        Dim retVal As Vbnet_EnviaSMS1.ViaNett.GetSubAccountConsumption1Response = CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).GetSubAccountConsumption1(inValue)
-        Return retVal.GetSubAccountConsumption1Result
+        Return Me.GetSubAccountConsumption1(inValue).GetSubAccountConsumption1Result
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -682,7 +673,7 @@ Public Class CPAWebServiceSoapClient
         inValue.Password = Password
         inValue.StartDate = StartDate
         inValue.EndDate = EndDate
-        Return CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).GetSubAccountConsumption1Async(inValue)
+        Return Me.GetSubAccountConsumption1Async(inValue)
     End Function
     
     ''' <summary>
@@ -715,8 +706,7 @@ Public Class CPAWebServiceSoapClient
         inValue.Keyword = Keyword
         inValue.CampaignId = CampaignId
         inValue.TypeId = TypeId
-        Dim retVal As Vbnet_EnviaSMS1.ViaNett.CreateKeyword2Response = CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).CreateKeyword2(inValue)
-        Return retVal.CreateKeyword2Result
+        Return Me.CreateKeyword2(inValue).CreateKeyword2Result
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -737,7 +727,7 @@ Public Class CPAWebServiceSoapClient
         inValue.Keyword = Keyword
         inValue.CampaignId = CampaignId
         inValue.TypeId = TypeId
-        Return CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).CreateKeyword2Async(inValue)
+        Return Me.CreateKeyword2Async(inValue)
     End Function
     
     ''' <summary>
@@ -808,8 +798,7 @@ Public Class CPAWebServiceSoapClient
         inValue.NumberLookupEnabled = NumberLookupEnabled
         inValue.SmsConfirmEnabled = SmsConfirmEnabled
         inValue.WebtoolsMoSyntaxForwardEnabled = WebtoolsMoSyntaxForwardEnabled
-        Dim retVal As Vbnet_EnviaSMS1.ViaNett.SetupEnabledOrDisabledServicesOnKeyword1Response = CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).SetupEnabledOrDisabledServicesOnKeyword1(inValue)
-        Return retVal.SetupEnabledOrDisabledServicesOnKeyword1Result
+        Return Me.SetupEnabledOrDisabledServicesOnKeyword1(inValue).SetupEnabledOrDisabledServicesOnKeyword1Result
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -834,7 +823,7 @@ Public Class CPAWebServiceSoapClient
         inValue.NumberLookupEnabled = NumberLookupEnabled
         inValue.SmsConfirmEnabled = SmsConfirmEnabled
         inValue.WebtoolsMoSyntaxForwardEnabled = WebtoolsMoSyntaxForwardEnabled
-        Return CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).SetupEnabledOrDisabledServicesOnKeyword1Async(inValue)
+        Return Me.SetupEnabledOrDisabledServicesOnKeyword1Async(inValue)
     End Function
     
     Public Function GetKeywordAdvancedReplyConfig1(ByVal Username As String, ByVal Password As String, ByVal MCC As Integer, ByVal AccessNumber As String, ByVal Keyword As String) As Vbnet_EnviaSMS1.ViaNett.AdvancedReplyConfigResponse Implements Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap.GetKeywordAdvancedReplyConfig1
@@ -902,8 +891,7 @@ Public Class CPAWebServiceSoapClient
         inValue.Password = Password
         inValue.FromDate = FromDate
         inValue.ToDate = ToDate
-        Dim retVal As Vbnet_EnviaSMS1.ViaNett.GetKeywordTraffic1Response = CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).GetKeywordTraffic1(inValue)
-        Return retVal.GetKeywordTraffic1Result
+        Return Me.GetKeywordTraffic1(inValue).GetKeywordTraffic1Result
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -921,7 +909,7 @@ Public Class CPAWebServiceSoapClient
         inValue.Password = Password
         inValue.FromDate = FromDate
         inValue.ToDate = ToDate
-        Return CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).GetKeywordTraffic1Async(inValue)
+        Return Me.GetKeywordTraffic1Async(inValue)
     End Function
     
     Public Function ListKeywords1(ByVal Username As String, ByVal Password As String) As Vbnet_EnviaSMS1.ViaNett.ListKeywordsResponse Implements Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap.ListKeywords1
@@ -957,8 +945,7 @@ Public Class CPAWebServiceSoapClient
         inValue.Keyword = Keyword
         inValue.CampaignId = CampaignId
         inValue.TypeId = TypeId
-        Dim retVal As Vbnet_EnviaSMS1.ViaNett.UpdateKeyword2Response = CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).UpdateKeyword2(inValue)
-        Return retVal.UpdateKeyword2Result
+        Return Me.UpdateKeyword2(inValue).UpdateKeyword2Result
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -979,7 +966,7 @@ Public Class CPAWebServiceSoapClient
         inValue.Keyword = Keyword
         inValue.CampaignId = CampaignId
         inValue.TypeId = TypeId
-        Return CType(Me,Vbnet_EnviaSMS1.ViaNett.CPAWebServiceSoap).UpdateKeyword2Async(inValue)
+        Return Me.UpdateKeyword2Async(inValue)
     End Function
     
     ''' <summary>
