@@ -22,29 +22,29 @@ Public Class SendSMS_Advanced4Request
     <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=0)>  _
     Public UserName As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=1)>  _
-    Public PassWord As String
-    
     ''' <summary>
     ''' Order sets this element's position in the body, and members are written in ascending
     ''' Order. Swapping two values reorders the XML even though the field declarations stay
     ''' where they are.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=2)>  _
-    Public MsgID As Integer
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=1)>  _
+    Public PassWord As String
     
     ''' <summary>
     ''' Integer, Long, Short and Boolean members are not nullable, so they are always written. A
     ''' zero or False is sent as that value, and these members cannot be left out of the
     ''' request.
     ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=3)>  _
-    Public FromNr As Long
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=2)>  _
+    Public MsgID As Integer
     
     ''' <summary>
     ''' A number held as Long cannot keep leading zeros. For example, the text "0012345" parsed
     ''' into this field is sent as 12345.
     ''' </summary>
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=3)>  _
+    Public FromNr As Long
+    
     <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=4)>  _
     Public FromAlpha As String
     
@@ -54,13 +54,13 @@ Public Class SendSMS_Advanced4Request
     <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=6)>  _
     Public Msg As String
     
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=7)>  _
-    Public PriceGroup As Short
-    
     ''' <summary>
     ''' Short holds -32768 to 32767. Under Option Strict an Integer must be converted
     ''' explicitly, and CShort throws OverflowException for 40000.
     ''' </summary>
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=7)>  _
+    Public PriceGroup As Short
+    
     <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://smsc.vianett.no/CPA/", Order:=8)>  _
     Public CampaignID As Integer
     
